@@ -1,0 +1,2 @@
+#!/bin/sh
+sgfgsysproxy.exe off
