@@ -82,10 +82,10 @@ Public Class Pokemon
     ''' or axeww. The system proxy worker always starts first, so keep that order in all three.
     ''' </summary>
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
+        FGUI.Show()
         FGUI.sysproxyw.RunWorkerAsync()
         FGUI.dragapultw.RunWorkerAsync()
         FGUI.NotifyIcon1.ShowBalloonTip(5000, "神龟翻滚", "连接成功！", ToolTipIcon.Info)
-        FGUI.Show()
         ' This blocks the UI thread for 500 ms, so this form stays visible but unresponsive over
         ' FGUI until it closes.
         System.Threading.Thread.Sleep(500)
@@ -93,19 +93,19 @@ Public Class Pokemon
     End Sub
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
+        FGUI.Show()
         FGUI.sysproxyw.RunWorkerAsync()
         FGUI.cramorantw.RunWorkerAsync()
         FGUI.NotifyIcon1.ShowBalloonTip(5000, "神龟翻滚", "连接成功！", ToolTipIcon.Info)
-        FGUI.Show()
         System.Threading.Thread.Sleep(500)
         Me.Close()
     End Sub
 
     Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
+        FGUI.Show()
         FGUI.sysproxyw.RunWorkerAsync()
         FGUI.axeww.RunWorkerAsync()
         FGUI.NotifyIcon1.ShowBalloonTip(5000, "神龟翻滚", "连接成功！", ToolTipIcon.Info)
-        FGUI.Show()
         System.Threading.Thread.Sleep(500)
         Me.Close()
     End Sub
