@@ -5,7 +5,7 @@ Public Class FGUI
     Public Declare Auto Function ReleaseCapture Lib "user32.dll" () As Boolean
     Public Declare Auto Function SendMessage Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As IntPtr
     Public Const WM_SYSCOMMAND As Integer = &H112
-    Public Const SC_MOVE As Integer = &HF012
+    Public Const SC_MOVE As Integer = &HF010
     Public Const HTCAPTION As Integer = &H2
 
     Private Sub frm1_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
