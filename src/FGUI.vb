@@ -93,7 +93,8 @@ Public Class FGUI
     End Sub
 
     Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
-        Process.Start("fix.bat")
+        Dim folder = IO.Path.GetDirectoryName(GetType(FGUI).Assembly.Location)
+        Process.Start(New ProcessStartInfo(IO.Path.Combine(folder, "fix.bat")) With {.WorkingDirectory = folder})?.Dispose()
         NewSGFGManifest.Show()
         Threading.Thread.Sleep(500)
         Me.Close()

@@ -104,8 +104,7 @@ Public Class NewSGFGManifest
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        ' The relative name resolves against the current working directory, which need not be the
-        ' executable's folder.
-        Process.Start("fix.bat")
+        Dim folder = IO.Path.GetDirectoryName(GetType(NewSGFGManifest).Assembly.Location)
+        Process.Start(New ProcessStartInfo(IO.Path.Combine(folder, "fix.bat")) With {.WorkingDirectory = folder})?.Dispose()
     End Sub
 End Class
