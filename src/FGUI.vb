@@ -120,7 +120,7 @@ Public Class FGUI
         crw.Close()
     End Sub
 
-    Private Sub BackgroundWorker1_DoWork(sender As Object, e As DoWorkEventArgs) Handles axeww.DoWork
+    Private Sub axeww_DoWork(sender As Object, e As DoWorkEventArgs) Handles axeww.DoWork
         Dim aw As New Process
         aw.StartInfo.FileName = "sgfgcore.exe"
         ' Unlike the other relays, this one connects over plain ws on port 80, not wss on 443.
