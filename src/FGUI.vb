@@ -8,7 +8,7 @@ Public Class FGUI
     Public Const SC_MOVE As Integer = &HF010
     Public Const HTCAPTION As Integer = &H2
 
-    Private Sub frm1_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
+    Private Sub FGUI_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
         ' 判断是否按下鼠标左键
         If e.Button = MouseButtons.Left Then
             ReleaseCapture()

@@ -8,7 +8,7 @@ Public Class NewSGFGManifest
     Public Const HTCAPTION As Integer = 2
 #End Region
 
-    Private Sub frm1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub NewSGFGManifest_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             ReleaseCapture()
             ' SC_MOVE + HTCAPTION gives 0xF012, which starts a system move as if the caption were
