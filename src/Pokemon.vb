@@ -3,7 +3,7 @@
 ''' label under it puts a tip in the bottom line.
 ''' </summary>
 Public Class Pokemon
-    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles tip.Click
+    Private Sub tip_Click(sender As Object, e As EventArgs) Handles tip.Click
 
     End Sub
 
@@ -15,7 +15,7 @@ Public Class Pokemon
         tip.Text = "TIP:多龙巴鲁托的原型可能是基于笠头螈和隐形战机，尤其指B-2——目前世界上唯一的隐身战略轰炸机"
     End Sub
 
-    Private Sub Label1_Click_1(sender As Object, e As EventArgs) Handles Label1.Click
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
         tip.Text = "TIP:大木博士让你自己看地图"
     End Sub
 
